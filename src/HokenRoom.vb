@@ -14,7 +14,7 @@ Public Class HokenRoom
     Dim OrgTenki As Integer       '現在の天気
 
     Private Sub HokenRoom_Load(sender As Object, e As EventArgs) Handles Me.Load
-        Dim ill As Short, ret As Boolean = True
+        Dim ret As Boolean = True
         Drv = My.Application.Info.DirectoryPath     'EXEのディレクトリパス
         ' Makes sure the folder path ends with a backslash before file names are appended.
         If Drv.Substring(Len(Drv) - 1, 1) <> "\" Then Drv = Drv & "\"
@@ -99,19 +99,7 @@ Public Class HokenRoom
         P(2) = New Pen(Color.Black, 2)
         P(3) = New Pen(Color.Black, 3)
 
-        '傷病名設定
-        ComboBox5.Items.Clear() : ComboBox5.Items.Add("")
-        ComboBox6.Items.Clear() : ComboBox6.Items.Add("")
-        ComboBox7.Items.Clear() : ComboBox7.Items.Add("")
-        ComboBox8.Items.Clear() : ComboBox8.Items.Add("")
-        ComboBox9.Items.Clear() : ComboBox9.Items.Add("")
-        For ill = 1 To 30
-            ComboBox5.Items.Add(Illname(0, ill))
-            ComboBox6.Items.Add(Illname(1, ill))
-            ComboBox7.Items.Add(Illname(2, ill))
-            ComboBox8.Items.Add(Illname(3, ill))
-            ComboBox9.Items.Add(Illname(4, ill))
-        Next ill
+        Call CodeBoxSet()
 
         データ初期化ToolStripMenuItem.Enabled = Admin
         コード表ToolStripMenuItem.Enabled = Admin
@@ -141,6 +129,23 @@ Public Class HokenRoom
 
         ComboBox10.Enabled = Admin  '2022/08/16
         LoadOK = True
+    End Sub
+
+    Public Sub CodeBoxSet()
+        Dim ill As Short
+        '傷病名設定
+        ComboBox5.Items.Clear() : ComboBox5.Items.Add("")
+        ComboBox6.Items.Clear() : ComboBox6.Items.Add("")
+        ComboBox7.Items.Clear() : ComboBox7.Items.Add("")
+        ComboBox8.Items.Clear() : ComboBox8.Items.Add("")
+        ComboBox9.Items.Clear() : ComboBox9.Items.Add("")
+        For ill = 1 To 30
+            ComboBox5.Items.Add(Illname(0, ill))
+            ComboBox6.Items.Add(Illname(1, ill))
+            ComboBox7.Items.Add(Illname(2, ill))
+            ComboBox8.Items.Add(Illname(3, ill))
+            ComboBox9.Items.Add(Illname(4, ill))
+        Next ill
     End Sub
 
     Private Sub GridSet()

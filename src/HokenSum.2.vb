@@ -5,7 +5,10 @@ Partial Public Class HokenSum
     ''' Prepares the window on opening. Each step fills or selects a control that later steps or
     ''' event handlers read, and LoadOK is set only at the end.
     ''' </summary>
-    Private Sub HokenSum_Load(sender As Object, e As EventArgs)
+    Private Sub HokenSum_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' ckMonth and MonthMei follow CheckBox1 to 12 (4月 to 3月), ckGaku the grades 1 to 3.
+        ReDim ckMonth(11), ckGaku(3)
+        MonthMei = New String() {"4月", "5月", "6月", "7月", "8月", "9月", "10月", "11月", "12月", "1月", "2月", "3月"}
 
         ' Only tab 1 gets the suffix. Tabs 5 to 8 take IllTitle(1) to (4) in order, and tabs 2 to
         ' 4 keep their designer text. The control needs at least nine pages.

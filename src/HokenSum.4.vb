@@ -315,14 +315,12 @@ Partial Public Class HokenSum
                 SheetPrt(Grid3, sender, e)
                 Dim bmpimage As Image
 
+                ' The chart reaches the page as the image that SaveImage writes to the stream.
                 Using stream As New System.IO.MemoryStream()
                     Chart1.SaveImage(stream, System.Drawing.Imaging.ImageFormat.Bmp)
-                    Clipboard.SetDataObject(New System.Drawing.Bitmap(stream))
+                    bmpimage = New System.Drawing.Bitmap(stream)
+                    e.Graphics.DrawImage(bmpimage, Leftmerge, 200, Chart1.Width, Chart1.Height)
                 End Using
-                ' The chart reaches the page through the clipboard, so printing this tab replaces
-                ' whatever the user had copied.
-                bmpimage = My.Computer.Clipboard.GetImage()
-                e.Graphics.DrawImage(bmpimage, Leftmerge, 200, Chart1.Width, Chart1.Height)
 
             Case 4
 
@@ -336,10 +334,9 @@ Partial Public Class HokenSum
 
                 Using stream As New System.IO.MemoryStream()
                     Chart2.SaveImage(stream, System.Drawing.Imaging.ImageFormat.Bmp)
-                    Clipboard.SetDataObject(New System.Drawing.Bitmap(stream))
+                    bmpimage = New System.Drawing.Bitmap(stream)
+                    e.Graphics.DrawImage(bmpimage, Leftmerge, 200, Chart2.Width, Chart2.Height)
                 End Using
-                bmpimage = My.Computer.Clipboard.GetImage()
-                e.Graphics.DrawImage(bmpimage, Leftmerge, 200, Chart2.Width, Chart2.Height)
 
             ' Tabs 5 to 8 share one print layout and differ only in the grid.
             Case 5, 6, 7, 8
@@ -420,7 +417,7 @@ Partial Public Class HokenSum
 
     End Sub
 
-    Private Sub HokenSum_FormClosed(sender As Object, e As FormClosedEventArgs)
+    Private Sub HokenSum_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
         MyBase.Dispose()
     End Sub
 

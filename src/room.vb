@@ -144,7 +144,7 @@ Module room
             HokenData.Situdo = ""
             HokenData.Tenki = 0
             HokenData.comment = ""
-            HokenData.RoomData = Nothing
+            ReDim HokenData.RoomData(49)
             FilePut(1, HokenData, recNo)
         Next
         Cursor.Current = Cursors.Default

@@ -1,0 +1,116 @@
+Imports System.Collections.Concurrent
+Imports System.Threading
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+' The program's forms and its default instances (My.Forms) belong to one thread: every test runs
+' its steps on this one STA thread, and answers the program's modal dialogs from a timer.
+Module UI
+    Private ReadOnly Work As New BlockingCollection(Of Action)
+    Private ReadOnly Thread As Thread = StartThread()
+
+    Private Function StartThread() As Thread
+        Dim t As New Thread(Sub()
+                                For Each a As Action In Work.GetConsumingEnumerable()
+                                    a()
+                                Next
+                            End Sub)
+        t.IsBackground = True
+        t.SetApartmentState(ApartmentState.STA)
+        t.Start()
+        Return t
+    End Function
+
+    Private ReadOnly Pending As New List(Of System.Windows.Forms.Timer)
+
+    ' Runs a test's steps on the UI thread; afterwards every answer not given and every form still
+    ' open are dropped.
+    Sub Run(ByVal steps As Action)
+        Dim failure As Exception = Nothing
+        Using done As New ManualResetEventSlim
+            Work.Add(Sub()
+                         Try
+                             steps()
+                         Catch ex As Exception
+                             failure = ex
+                         Finally
+                             For Each t As System.Windows.Forms.Timer In Pending
+                                 t.Dispose()
+                             Next
+                             Pending.Clear()
+                             For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                 f.Dispose()
+                             Next
+                             done.Set()
+                         End Try
+                     End Sub)
+            If Not done.Wait(TimeSpan.FromMinutes(2)) Then Throw New TimeoutException("the UI steps did not end")
+        End Using
+        If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
+    End Sub
+
+    ' Once a form whose class is named typeName is open, answer it (on the UI thread).
+    Sub WhenOpen(ByVal typeName As String, ByVal answer As Action(Of Form))
+        Dim t As New System.Windows.Forms.Timer With {.Interval = 50}
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms
+                                   If f.GetType().Name = typeName AndAlso f.Visible Then
+                                       t.Stop()
+                                       answer(f)
+                                       Exit For
+                                   End If
+                               Next
+                           End Sub
+        Pending.Add(t)
+        t.Start()
+    End Sub
+
+    ' The program's default instances (My.Forms) and settings, as its own code reaches them.
+    ReadOnly Property Forms As Global.HokenRoom.My.MyProject.MyForms
+        Get
+            Return Global.HokenRoom.My.MyProject.Forms
+        End Get
+    End Property
+
+    ReadOnly Property Settings As Global.HokenRoom.My.MySettings
+        Get
+            Return Global.HokenRoom.My.MySettings.Default
+        End Get
+    End Property
+
+    ReadOnly Property ProgramDir As String
+        Get
+            Return IO.Path.GetDirectoryName(GetType(Global.HokenRoom.HokenRoom).Assembly.Location)
+        End Get
+    End Property
+
+    ' The passwords are the settings' defaults.
+    Function DefaultPassword(ByVal name As String) As String
+        Return CStr(Settings.Properties(name).DefaultValue)
+    End Function
+
+    Sub AnswerLogin(ByVal password As String)
+        WhenOpen("Login", Sub(f)
+                              Dim login As Global.HokenRoom.Login = f
+                              login.TextBox1.Text = password
+                              login.Button1.PerformClick()
+                          End Sub)
+    End Sub
+
+    ' A fresh data folder and default settings, then the login and the main window as the
+    ' program opens them; the year file is new, so its 新規作成 message is answered.
+    Function StartMain(Optional ByVal admin As Boolean = True) As Global.HokenRoom.HokenRoom
+        Dim data As String = IO.Path.Combine(IO.Path.GetTempPath(), "hoken-" & Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(data)
+        Settings.データの場所 = data & "\"
+        Settings.管理者パスワード = DefaultPassword("管理者パスワード")
+        Settings.一般パスワード = DefaultPassword("一般パスワード")
+        IO.File.Delete(IO.Path.Combine(ProgramDir, "Hoken.INI"))
+        IO.File.Delete(IO.Path.Combine(ProgramDir, "ILL.DAT"))
+        AnswerLogin(DefaultPassword(If(admin, "管理者パスワード", "一般パスワード")))
+        Forms.Login.ShowDialog()
+        WhenOpen("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.OK)
+        Forms.HokenRoom.Show()
+        Return Forms.HokenRoom
+    End Function
+End Module
