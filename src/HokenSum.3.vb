@@ -234,7 +234,7 @@ Partial Public Class HokenSum
                                     IllCODE = CShort(code)
                                     SumType = 1
                                     SumSS()
-                                    For q As Short = 1 To 2
+                                    For q As Short = 1 To 3
                                         code = room.HokenData.RoomData(i - 1).Bikou(q - 1)
                                         If code < 0 Or code > 30 Then code = 0
                                         Sheet(13 + q, ct - 1).Value = room.Illname(q + 1, code)

@@ -147,9 +147,9 @@ Public Class SeitoInfo
                                     personS1 = IkRight(Str(p - 9), 2) & "月" & IkRight(Str((M - 1) Mod 31 + 1), 2) & "日"
                             End Select
                             DataGridView1.Item(1, k - 1).Value = personS1
-                            ' The year comes from the main form's ComboBox1 text. Weekday returns
-                            ' 1 (Sunday) to 7, hence wd - 1.
-                            wd = Weekday(CDate(My.Forms.HokenRoom.ComboBox1.Text + personS))
+                            ' The year is the school year's for April to December, the next one's
+                            ' for January to March. Weekday returns 1 (Sunday) to 7, hence wd - 1.
+                            wd = Weekday(CDate(If(p <= 9, selectYear0, selectYear1) + personS))
                             DataGridView1.Item(2, k - 1).Value = YoubiDat(wd - 1)
                             j = HokenData.RoomData(l - 1).Ill
                             ' Codes outside 0 to 30 fall back to 0 so the Illname and Illbunrui

@@ -113,4 +113,66 @@ Module UI
         Forms.HokenRoom.Show()
         Return Forms.HokenRoom
     End Function
+
+    ' Picks a day of the shown school year in the calendar combos, as the user does.
+    Sub ShowDay(ByVal main As Global.HokenRoom.HokenRoom, ByVal month As Integer, ByVal day As Integer)
+        main.ComboBox1.SelectedIndex = If(month <= 3, 1, 0)
+        main.ComboBox2.SelectedIndex = If(month <= 3, month - 1, month - 4)
+        main.ComboBox3.SelectedIndex = day - 1
+    End Sub
+
+    ' Enters a student in the roster through データ作成.
+    Sub AddStudent(ByVal main As Global.HokenRoom.HokenRoom, ByVal grade As Integer, ByVal cls As Integer, ByVal no As Integer, ByVal name As String, ByVal sex As String)
+        WhenOpen("SeitoMake", Sub(f)
+                                  Dim make As Global.HokenRoom.SeitoMake = f
+                                  make.ComboBox1.SelectedIndex = grade - 1
+                                  make.ComboBox2.SelectedIndex = cls - 1
+                                  make.DataGridView1(1, no - 1).Value = name
+                                  make.DataGridView1(2, no - 1).Value = sex
+                                  make.Button1.PerformClick()
+                              End Sub)
+        main.データ作成ToolStripMenuItem.PerformClick()
+    End Sub
+
+    ' Edits the code lists through コード表 and saves them: each code is its number, its grid
+    ' column (1 傷病名, 2 分類, 3 処置, 4 場所 ...) and its text.
+    Sub SaveCodes(ByVal main As Global.HokenRoom.HokenRoom, ByVal ParamArray codes()() As Object)
+        WhenOpen("CodeMake", Sub(f)
+                                 Dim make As Global.HokenRoom.CodeMake = f
+                                 For Each code As Object() In codes
+                                     make.DataGridView1(code(1), code(0) - 1).Value = code(2)
+                                 Next
+                                 make.Button1.PerformClick()
+                                 make.Button2.PerformClick()
+                             End Sub)
+        main.コード表ToolStripMenuItem.PerformClick()
+    End Sub
+
+    ' Types a visit into a row of the day's grid: 年, 組, 番, then the 傷病名, 処置 and 場所 combos.
+    Sub EnterVisit(ByVal main As Global.HokenRoom.HokenRoom, ByVal row As Integer, ByVal grade As Integer, ByVal cls As Integer, ByVal no As Integer, Optional ByVal ill As Integer = 0, Optional ByVal result As Integer = 0, Optional ByVal place As Integer = 0)
+        Dim grid As DataGridView = main.DataGridView1
+        grid(1, row).Value = CStr(grade)
+        grid(2, row).Value = CStr(cls)
+        grid(3, row).Value = CStr(no)
+        grid.CurrentCell = grid(6, row)
+        main.ComboBox5.SelectedIndex = ill
+        grid.CurrentCell = grid(11, row)
+        main.ComboBox6.SelectedIndex = result
+        grid.CurrentCell = grid(12, row)
+        main.ComboBox7.SelectedIndex = place
+    End Sub
+
+    ' Prints through the print options dialog, 印刷 or キャンセル, into a preview: the pages made.
+    Function PrintedPages(ByVal document As Printing.PrintDocument, ByVal print As Action, Optional ByVal landscape As Boolean = False, Optional ByVal cancel As Boolean = False) As Printing.PreviewPageInfo()
+        Dim preview As New Printing.PreviewPrintController
+        document.PrintController = preview
+        WhenOpen("PrtOption", Sub(f)
+                                  Dim options As Global.HokenRoom.PrtOption = f
+                                  options.CheckBox1.Checked = landscape
+                                  If cancel Then options.Button2.PerformClick() Else options.Button1.PerformClick()
+                              End Sub)
+        print()
+        Return preview.GetPreviewPageInfo()
+    End Function
+
 End Module
