@@ -473,7 +473,7 @@ Module Module0
         'テキスト形式かどうか調べる
         If iData.GetDataPresent(DataFormats.Text) Then
             'テキスト形式でデータを取得する
-            str = CType(iData.GetData(DataFormats.Text), String)
+            str = CType(iData.GetData(DataFormats.UnicodeText), String)
         End If
         C_xmax = 0
         C_ymax = 0
