@@ -10,4 +10,4 @@ fi
 pgrep -x cupsd >/dev/null || cupsd
 for i in $(seq 1 50); do lpstat -r >/dev/null 2>&1 && break; sleep 0.2; done
 lpstat -p PDF >/dev/null 2>&1 || lpadmin -p PDF -E -v cups-pdf:/ -m lsb/usr/cups-pdf/CUPS-PDF_opt.ppd
-lpoptions -d PDF >/dev/null
+lpadmin -d PDF
