@@ -64,42 +64,49 @@ Partial Class CodeMake
         Me.Column1.HeaderText = "コード"
         Me.Column1.Name = "Column1"
         Me.Column1.ReadOnly = True
+        Me.Column1.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
         Me.Column1.Width = 45
         '
         'Column2
         '
         Me.Column2.HeaderText = "傷病名"
         Me.Column2.Name = "Column2"
+        Me.Column2.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
         Me.Column2.Width = 120
         '
         'Column3
         '
         Me.Column3.HeaderText = "分類"
         Me.Column3.Name = "Column3"
+        Me.Column3.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
         Me.Column3.Width = 60
         '
         'Column4
         '
         Me.Column4.HeaderText = "処置"
         Me.Column4.Name = "Column4"
+        Me.Column4.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
         Me.Column4.Width = 120
         '
         'Column5
         '
         Me.Column5.HeaderText = "場所"
         Me.Column5.Name = "Column5"
+        Me.Column5.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
         Me.Column5.Width = 100
         '
         'Column6
         '
         Me.Column6.HeaderText = "メモ"
         Me.Column6.Name = "Column6"
+        Me.Column6.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
         Me.Column6.Width = 100
         '
         'Column7
         '
         Me.Column7.HeaderText = "備考"
         Me.Column7.Name = "Column7"
+        Me.Column7.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
         Me.Column7.Width = 100
         '
         'ContextMenuStrip1

@@ -101,19 +101,22 @@ Partial Class SeitoMake
         Me.Column1.HeaderText = "番号"
         Me.Column1.Name = "Column1"
         Me.Column1.ReadOnly = True
-        Me.Column1.Width = 45
+        Me.Column1.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        Me.Column1.Width = 40
         '
         'Column2
         '
         Me.Column2.HeaderText = "氏名"
         Me.Column2.Name = "Column2"
-        Me.Column2.Width = 160
+        Me.Column2.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        Me.Column2.Width = 130
         '
         'Column3
         '
         Me.Column3.HeaderText = "性別"
         Me.Column3.Name = "Column3"
-        Me.Column3.Width = 50
+        Me.Column3.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        Me.Column3.Width = 40
         '
         'ContextMenuStrip1
         '

@@ -14,12 +14,35 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
         Pie
     End Enum
 
+    ' A collection of the chart's that has it drawn anew when it changes.
+    Public Class ChartCollection(Of T)
+        Inherits System.Collections.ObjectModel.Collection(Of T)
+        Private ReadOnly Owner As Control
+
+        Friend Sub New(ByVal owner As Control)
+            Me.Owner = owner
+        End Sub
+
+        Protected Overrides Sub InsertItem(ByVal index As Integer, ByVal item As T)
+            MyBase.InsertItem(index, item)
+            Owner.Invalidate()
+        End Sub
+
+        Protected Overrides Sub ClearItems()
+            MyBase.ClearItems()
+            Owner.Invalidate()
+        End Sub
+    End Class
+
     Public Class Title
         Public Property Text As String
     End Class
 
     Public Class TitleCollection
-        Inherits System.Collections.ObjectModel.Collection(Of Title)
+        Inherits ChartCollection(Of Title)
+        Friend Sub New(ByVal owner As Control)
+            MyBase.New(owner)
+        End Sub
         Public Overloads Function Add(ByVal text As String) As Title
             Dim t As New Title With {.Text = text}
             Add(t)
@@ -56,7 +79,10 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
     End Class
 
     Public Class ChartAreaCollection
-        Inherits System.Collections.ObjectModel.Collection(Of ChartArea)
+        Inherits ChartCollection(Of ChartArea)
+        Friend Sub New(ByVal owner As Control)
+            MyBase.New(owner)
+        End Sub
         Public Overloads Function Add(ByVal name As String) As ChartArea
             Dim a As New ChartArea With {.Name = name}
             Add(a)
@@ -89,7 +115,10 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
     End Class
 
     Public Class SeriesCollection
-        Inherits System.Collections.ObjectModel.Collection(Of Series)
+        Inherits ChartCollection(Of Series)
+        Friend Sub New(ByVal owner As Control)
+            MyBase.New(owner)
+        End Sub
         Public Overloads Function Add(ByVal name As String) As Series
             Dim s As New Series With {.Name = name}
             Add(s)
@@ -101,10 +130,10 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
         Inherits Control
         Implements System.ComponentModel.ISupportInitialize
 
-        Public ReadOnly Property ChartAreas As New ChartAreaCollection
-        Public ReadOnly Property Legends As New System.Collections.ObjectModel.Collection(Of Legend)
-        Public ReadOnly Property Series As New SeriesCollection
-        Public ReadOnly Property Titles As New TitleCollection
+        Public ReadOnly Property ChartAreas As New ChartAreaCollection(Me)
+        Public ReadOnly Property Legends As New ChartCollection(Of Legend)(Me)
+        Public ReadOnly Property Series As New SeriesCollection(Me)
+        Public ReadOnly Property Titles As New TitleCollection(Me)
 
         Private Shared ReadOnly Palette As Color() = {Color.SteelBlue, Color.Orange, Color.SeaGreen, Color.Firebrick, Color.MediumPurple, Color.Sienna}
 
@@ -180,7 +209,7 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
                 Dim last As PointF = PointF.Empty
                 For i As Integer = 0 To s.Points.Count - 1
                     Dim v As Double = s.Points(i).YValue
-                    Dim len As Single = CSng(v / max) * If(horizontal, area.Width, area.Height)
+                    Dim len As Single = CSng(v / max / 1.15) * If(horizontal, area.Width, area.Height)
                     Dim tip As PointF
                     Using b As New SolidBrush(color)
                         Select Case s.ChartType

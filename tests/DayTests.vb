@@ -194,4 +194,16 @@ Public Class DayTests
                End Sub)
     End Sub
 
+    <Fact>
+    Sub StudentViewOpensForTheLastClassAndNumber()
+        UI.Run(Sub()
+                   Dim main = StartMain()
+                   AddStudent(main, 3, 12, 100, "高橋三郎", "男")
+                   EnterVisit(main, 0, 3, 12, 100)
+                   main.この生徒の利用状況ToolStripMenuItem.PerformClick()
+                   Assert.Equal("高橋三郎", Forms.SeitoInfo.ToolStripLabel2.Text)
+                   Assert.Equal(1, Forms.SeitoInfo.DataGridView1.Rows.Count)
+               End Sub)
+    End Sub
+
 End Class
