@@ -1,5 +1,4 @@
 Module Module0
-    'ファイルアクセス用API
 
     '印刷関係
     Public lm As Integer, tm As Integer, prtOK As Boolean
