@@ -185,7 +185,7 @@ Public Class DayTests
                    view.Close()
 
                    main.DataGridView1.CurrentCell = main.DataGridView1(1, 3)
-                   GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main.DataGridView1, {EventArgs.Empty})
+                   DoubleClick(main.DataGridView1)
                    Assert.Equal(2, Forms.SeitoInfo.DataGridView1.Rows.Count)
                    Forms.SeitoInfo.Close()
 

@@ -74,16 +74,6 @@ Public Class DialogTests
                End Sub)
     End Sub
 
-    ' Opens 環境設定, changes what edit does, and answers OK or キャンセル.
-    Private Shared Sub ChangeOptions(ByVal main As HokenRoom.HokenRoom, ByVal edit As Action(Of RoomOption), Optional ByVal cancel As Boolean = False)
-        WhenOpen("RoomOption", Sub(f)
-                                   Dim options As RoomOption = f
-                                   edit(options)
-                                   If cancel Then options.Button2.PerformClick() Else options.Button1.PerformClick()
-                               End Sub)
-        main.環境設定ToolStripMenuItem.PerformClick()
-    End Sub
-
     <Fact>
     Sub OptionsAreWrittenToTheIniAndShowInTheGridAtOnce()
         UI.Run(Sub()

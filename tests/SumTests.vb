@@ -18,11 +18,7 @@ Public Class SumTests
         ShowDay(main, 1, 8)
         EnterVisit(main, 0, 1, 1, 1, ill:=2, place:=1)
         EnterVisit(main, 1, 2, 3, 15, ill:=1)
-        WhenOpen("RoomOption", Sub(f)
-                                   CType(f, RoomOption).CheckBox3.Checked = True   '表示 3: 備考
-                                   CType(f, RoomOption).Button1.PerformClick()
-                               End Sub)
-        main.環境設定ToolStripMenuItem.PerformClick()
+        ChangeOptions(main, Sub(o) o.CheckBox3.Checked = True)   '表示 3: 備考
         main.DataGridView1.CurrentCell = main.DataGridView1(14, 1)
         main.ComboBox9.SelectedIndex = 1   '備考
         main.利用者集計ToolStripMenuItem.PerformClick()
@@ -87,7 +83,7 @@ Public Class SumTests
                    Assert.Equal(2, sum.Grid2.Rows.Count)
 
                    sum.Grid2.CurrentCell = sum.Grid2(1, 1)
-                   GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(sum.Grid2, {EventArgs.Empty})
+                   DoubleClick(sum.Grid2)
                    Assert.Equal("山田花子", Forms.SeitoInfo.ToolStripLabel2.Text)
                    Assert.Equal(3, Forms.SeitoInfo.DataGridView1.Rows.Count)
                End Sub)

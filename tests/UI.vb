@@ -175,4 +175,19 @@ Module UI
         Return preview.GetPreviewPageInfo()
     End Function
 
+    ' Opens 環境設定, changes what edit does, and answers OK or キャンセル.
+    Sub ChangeOptions(ByVal main As Global.HokenRoom.HokenRoom, ByVal edit As Action(Of Global.HokenRoom.RoomOption), Optional ByVal cancel As Boolean = False)
+        WhenOpen("RoomOption", Sub(f)
+                                   Dim options As Global.HokenRoom.RoomOption = f
+                                   edit(options)
+                                   If cancel Then options.Button2.PerformClick() Else options.Button1.PerformClick()
+                               End Sub)
+        main.環境設定ToolStripMenuItem.PerformClick()
+    End Sub
+
+    ' A double-click on a control, as the user gives it.
+    Sub DoubleClick(ByVal control As Control)
+        GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
+    End Sub
+
 End Module
