@@ -478,6 +478,7 @@ Module Module0
         C_ymax = 0
 
         If str <> Nothing Then
+            str = str.Replace(vbCrLf, vbLf).Replace(vbLf, vbCrLf)    '行末がLFだけでもCRLFとして扱う
             Do
                 len = str.IndexOf(vbCrLf)
                 If len < 0 Then Exit Do

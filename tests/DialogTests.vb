@@ -3,16 +3,6 @@ Imports HokenRoom
 ' Issues 7, 8 and 9: the roster (データ作成), the code lists (コード表), 環境設定 and バージョン情報.
 Public Class DialogTests
 
-    ' Reads one record of a data file as the program stores it.
-    Private Shared Function Stored(Of T As Structure)(ByVal path As String, ByVal length As Integer, ByVal record As Integer) As T
-        Dim value As T
-        Dim number As Integer = FreeFile()
-        FileOpen(number, path.Replace("\", "/"), OpenMode.Random, OpenAccess.Read, OpenShare.Shared, length)
-        FileGet(number, value, record)
-        FileClose(number)
-        Return value
-    End Function
-
     <Fact>
     Sub RosterNamesReachTheFileAndTheVisitGrid()
         UI.Run(Sub()
@@ -36,14 +26,14 @@ Public Class DialogTests
                                              Dim make As SeitoMake = f
                                              make.ComboBox1.SelectedIndex = 1
                                              make.ComboBox2.SelectedIndex = 2
-                                             Clipboard.SetText("佐藤一郎" & vbTab & "男" & vbCrLf & "鈴木花子" & vbTab & "女" & vbCrLf)
+                                             Clipboard.SetText("佐藤一郎" & vbTab & "男" & vbLf & "鈴木花子" & vbTab & "女" & vbLf & "高橋三郎" & vbTab & "男" & vbLf)
                                              make.DataGridView1.CurrentCell = make.DataGridView1(1, 4)
                                              make.貼り付けToolStripMenuItem.PerformClick()
                                              make.Button1.PerformClick()
                                          End Sub)
                    main.データ作成ToolStripMenuItem.PerformClick()
                    SeitoOpen()
-                   Assert.Equal({"佐藤一郎", "男", "鈴木花子", "女"}, {SeitoName(1, 205), SeitoSex(1, 205), SeitoName(1, 206), SeitoSex(1, 206)})
+                   Assert.Equal({"佐藤一郎", "男", "鈴木花子", "女", "高橋三郎", "男"}, {SeitoName(1, 205), SeitoSex(1, 205), SeitoName(1, 206), SeitoSex(1, 206), SeitoName(1, 207), SeitoSex(1, 207)})
                    Assert.Equal({"", "", ""}, {SeitoName(1, 204), SeitoName(1, 5), SeitoName(0, 205)})
                End Sub)
     End Sub

@@ -84,6 +84,16 @@ Module UI
         End Get
     End Property
 
+    ' Reads one record of a data file as the program stores it.
+    Function Stored(Of T As Structure)(ByVal path As String, ByVal length As Integer, ByVal record As Integer) As T
+        Dim value As T
+        Dim number As Integer = FreeFile()
+        FileOpen(number, path.Replace("\", "/"), OpenMode.Random, OpenAccess.Read, OpenShare.Shared, length)
+        FileGet(number, value, record)
+        FileClose(number)
+        Return value
+    End Function
+
     ' The passwords are the settings' defaults.
     Function DefaultPassword(ByVal name As String) As String
         Return CStr(Settings.Properties(name).DefaultValue)
