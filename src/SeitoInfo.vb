@@ -55,6 +55,7 @@ Public Class SeitoInfo
 
     Private Sub DispInit()
         ToolStripLabel2.Text = ""
+        LabelSex.Text = ""
     End Sub
 
     Private Sub PersonDisp()

@@ -182,6 +182,8 @@ Public Class DayTests
 
                    view.コピーCToolStripButton.PerformClick()
                    Assert.Contains("頭痛", Clipboard.GetText())
+                   view.ToolStripComboBox3.SelectedIndex = 2
+                   Assert.Equal({"", ""}, {view.ToolStripLabel2.Text, view.LabelSex.Text})
                    view.Close()
 
                    main.DataGridView1.CurrentCell = main.DataGridView1(1, 3)
