@@ -228,6 +228,7 @@ Public Class HokenRoom
     End Sub
 
     Private Sub 終了ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 終了ToolStripMenuItem.Click
+        Call NissiSave()
         End
     End Sub
 
@@ -644,9 +645,9 @@ Public Class HokenRoom
         If MessageBox.Show("No" & Str(x + 1) & " のデータを削除します。" & vbCrLf &
                            "よろしいですか？", "行削除",
                    MessageBoxButtons.YesNo, MessageBoxIcon.Hand, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
-            ' Clearing cells and setting the combos to index 0 raises CellValueChanged for each
-            ' column. That handler writes a zero student value, blank times and zero codes to the
-            ' file for this row.
+            ' The combos are set to index 0 and every cell is cleared, which raises CellValueChanged
+            ' for each column, even when a combo was already at 0. That handler writes a zero
+            ' student value, blank times and zero codes to the file for this row.
             For y = 1 To DataGridView1.Columns.Count - 1
                 Select Case y
                     Case 6
@@ -659,9 +660,8 @@ Public Class HokenRoom
                         ComboBox8.SelectedIndex = 0
                     Case 14
                         ComboBox9.SelectedIndex = 0
-                    Case Else
-                        DataGridView1(y, x).Value = ""
                 End Select
+                DataGridView1(y, x).Value = ""
             Next
         End If
     End Sub
@@ -757,6 +757,8 @@ Public Class HokenRoom
                            "よろしいですか？", "新規作成",
                    MessageBoxButtons.YesNo, MessageBoxIcon.Hand, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
             Call DataInit()
+            OrgRec = 0
+            Call DataDisp()
         End If
     End Sub
 
@@ -927,6 +929,8 @@ Public Class HokenRoom
 
     Private Sub ComboBox10_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox10.SelectedIndexChanged
         Dim selYear As String
+        Call NissiSave()    '表示中の日誌はその年のファイルへ
+        OrgRec = 0
         Call DataOpen()
         If LoadOK = True Then
             selYear = ComboBox10.Text      '選択した年を退避

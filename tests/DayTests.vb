@@ -112,6 +112,15 @@ Public Class DayTests
                    Assert.Equal("曇", main.ComboBox4.Text)
                    Assert.Equal("24", main.TextBox1.Text)
                    Assert.Equal("60", main.TextBox3.Text)
+
+                   main.TextBox2.Text = "咳の生徒が多い"
+                   WhenOpen("MessageBoxForm", Sub(box) box.DialogResult = DialogResult.OK)
+                   main.ComboBox10.SelectedIndex -= 1
+                   ShowDay(main, 6, 2)
+                   Assert.Equal("来室者の様子" & vbCrLf & vbCrLf & vbCrLf, main.TextBox2.Text)
+                   main.ComboBox10.SelectedIndex += 1
+                   ShowDay(main, 6, 2)
+                   Assert.Equal("咳の生徒が多い", main.TextBox2.Text)
                End Sub)
     End Sub
 
@@ -120,14 +129,18 @@ Public Class DayTests
         UI.Run(Sub()
                    Dim main = StartMain()
                    AddStudent(main, 2, 3, 15, "山田花子", "女")
+                   SaveCodes(main, {1, 1, "相談"})
                    ShowDay(main, 7, 1)
                    EnterVisit(main, 0, 2, 3, 15)
                    EnterVisit(main, 1, 2, 3, 15)
-                   For Each answer In {DialogResult.No, DialogResult.Yes}
-                       main.DataGridView1.CurrentCell = main.DataGridView1(1, 1)
-                       WhenOpen("MessageBoxForm", Sub(box) box.DialogResult = answer)
+                   EnterVisit(main, 2, 2, 3, 15, ill:=1)
+                   For Each deletion In {(1, DialogResult.No), (1, DialogResult.Yes), (2, DialogResult.Yes)}
+                       main.DataGridView1.CurrentCell = main.DataGridView1(1, deletion.Item1)
+                       WhenOpen("MessageBoxForm", Sub(box) box.DialogResult = deletion.Item2)
                        main.行削除ToolStripMenuItem.PerformClick()
                    Next
+                   Assert.Equal("", main.DataGridView1(6, 2).Value)
+                   Assert.Equal(0S, Stored(Of room.RoomDat)(DataDrv & main.ComboBox10.Text & "年.dat", 2410, 94).RoomData(2).Ill)
                    ShowDay(main, 7, 2)
                    ShowDay(main, 7, 1)
                    Assert.Equal("山田花子", main.DataGridView1(4, 0).Value)
@@ -143,11 +156,16 @@ Public Class DayTests
                    AddStudent(main, 2, 3, 15, "山田花子", "女")
                    ShowDay(main, 7, 1)
                    EnterVisit(main, 0, 2, 3, 15)
+                   main.TextBox2.Text = "発熱の生徒が多い"
                    WhenOpen("MessageBoxForm", Sub(box) box.DialogResult = DialogResult.Yes)
                    main.データ初期化ToolStripMenuItem.PerformClick()
+                   Assert.Equal("", main.DataGridView1(4, 0).Value)
+                   Assert.Equal("合　計 0人", main.StatusStrip1.Items(3).Text)
+                   Assert.Equal(vbCrLf & vbCrLf & vbCrLf, main.TextBox2.Text)
                    ShowDay(main, 7, 2)
                    ShowDay(main, 7, 1)
                    Assert.Equal("", main.DataGridView1(4, 0).Value)
+                   Assert.Equal(vbCrLf & vbCrLf & vbCrLf, main.TextBox2.Text)
                End Sub)
     End Sub
 
