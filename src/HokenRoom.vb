@@ -936,7 +936,7 @@ Public Class HokenRoom
             selYear = ComboBox10.Text      '選択した年を退避
             ' After a different school year is picked, the view jumps to 4月1日 of that year. The
             ' file is reopened even when the year is unchanged.
-            If selYear <> IkLeft(ComboBox1.Text, 4) Then    '退避した年と異なれば
+            If selYear <> IkLeft(ComboBox1.Items(0).ToString, 4) Then    '退避した年と異なれば
                 ComboBox1.Items.Clear()
                 ComboBox1.Items.Add(ComboBox10.Text & "年")
                 ComboBox1.Items.Add(ComboBox10.Text + 1 & "年")

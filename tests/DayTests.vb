@@ -33,6 +33,10 @@ Public Class DayTests
                    main.Button2.PerformClick()
                    Assert.Equal(Date.Today, Shown(main))
                    Assert.Equal(CStr(year), main.ComboBox10.Text)
+                   ShowDay(main, 1, 1)
+                   WhenOpen("MessageBoxForm", Sub(box) box.DialogResult = DialogResult.OK)
+                   main.ComboBox10.SelectedIndex += 1
+                   Assert.Equal(New Date(year + 1, 4, 1), Shown(main))
                End Sub)
     End Sub
 
