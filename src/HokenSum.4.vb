@@ -320,6 +320,7 @@ Partial Public Class HokenSum
                     Chart1.SaveImage(stream, System.Drawing.Imaging.ImageFormat.Bmp)
                     bmpimage = New System.Drawing.Bitmap(stream)
                     e.Graphics.DrawImage(bmpimage, Leftmerge, 200, Chart1.Width, Chart1.Height)
+                    bmpimage.Dispose()
                 End Using
 
             Case 4
@@ -336,6 +337,7 @@ Partial Public Class HokenSum
                     Chart2.SaveImage(stream, System.Drawing.Imaging.ImageFormat.Bmp)
                     bmpimage = New System.Drawing.Bitmap(stream)
                     e.Graphics.DrawImage(bmpimage, Leftmerge, 200, Chart2.Width, Chart2.Height)
+                    bmpimage.Dispose()
                 End Using
 
             ' Tabs 5 to 8 share one print layout and differ only in the grid.

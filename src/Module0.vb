@@ -204,7 +204,7 @@ Module Module0
                                 ColHeadText = room.tempStr    '複数行の場合
                                 If ColHeadText.IndexOf(vbCrLf) > 0 Then
                                     For I = 1 To Len(ColHeadText)
-                                        If Mid(ColHeadText, I, 1) = vbCrLf Then Znum = Znum + 1
+                                        If Mid(ColHeadText, I, 2) = vbCrLf Then Znum = Znum + 1
                                     Next I
                                     If Znum > 2 Then
                                         e.Graphics.DrawString(room.tempStr, PrtFont, Brushes.Black, CellX, YMax + TitleFont.Height + MidasiMergin)
@@ -413,7 +413,7 @@ Module Module0
             Try
                 Clipboard.SetDataObject(G.GetClipboardContent)
             Catch ex As System.Runtime.InteropServices.ExternalException
-                '何もしない
+                Exit Sub    'コピーできなければ消さない
             End Try
         End If
         For X = 0 To G.Rows.Count - 1
@@ -484,11 +484,11 @@ Module Module0
                 If len < 0 Then Exit Do
                 C_ymax = C_ymax + 1
                 StrSpl(C_ymax) = Left(str, len)
-                str = Right(str, str.Length - len - 1)
+                str = Right(str, str.Length - len - 2)
             Loop
             C_ymax = C_ymax + 1
             StrSpl(C_ymax) = str
-            If StrSpl(C_ymax).Length = 1 And Asc(StrSpl(C_ymax)) <= 10 Then C_ymax = C_ymax - 1 'Char$0
+            If StrSpl(C_ymax) = "" OrElse (StrSpl(C_ymax).Length = 1 And Asc(StrSpl(C_ymax)) <= 10) Then C_ymax = C_ymax - 1 '最後の改行の後かChar$0
 
             For Y = 1 To C_ymax
                 str = StrSpl(Y)
@@ -539,7 +539,7 @@ Module Module0
     End Function
 
     '文字列の左
-    Public Function IkLeft(ByRef temp As String, ByVal ct As Integer) As String
+    Public Function IkLeft(ByVal temp As String, ByVal ct As Integer) As String
         Dim L As Integer
         temp = temp & Space(ct)
         L = Len(temp)
@@ -675,7 +675,7 @@ Module Module0
         Try
             Dim fs As System.Security.AccessControl.FileSecurity = f.GetAccessControl()
             Dim rule As New System.Security.AccessControl.FileSystemAccessRule(
-                "Everyone",
+                System.Security.Principal.WindowsIdentity.GetCurrent().Name,
                 System.Security.AccessControl.FileSystemRights.FullControl,
                 System.Security.AccessControl.AccessControlType.Allow)
             fs.AddAccessRule(rule)

@@ -22,6 +22,7 @@ Public Class DialogTests
     Sub PastedClassListFillsNamesAndSexesFromTheCurrentCell()
         UI.Run(Sub()
                    Dim main = StartMain()
+                   Dim pasted As Object = Nothing
                    WhenOpen("SeitoMake", Sub(f)
                                              Dim make As SeitoMake = f
                                              make.ComboBox1.SelectedIndex = 1
@@ -29,11 +30,16 @@ Public Class DialogTests
                                              Clipboard.SetText("佐藤一郎" & vbTab & "男" & vbLf & "鈴木花子" & vbTab & "女" & vbLf & "高橋三郎" & vbTab & "男" & vbLf)
                                              make.DataGridView1.CurrentCell = make.DataGridView1(1, 4)
                                              make.貼り付けToolStripMenuItem.PerformClick()
+                                             Clipboard.SetText("伊藤五郎" & vbCrLf & "渡辺六子")    '一列だけ、行末CRLF
+                                             make.DataGridView1.CurrentCell = make.DataGridView1(1, 7)
+                                             make.貼り付けToolStripMenuItem.PerformClick()
+                                             pasted = make.DataGridView1(1, 8).Value
                                              make.Button1.PerformClick()
                                          End Sub)
                    main.データ作成ToolStripMenuItem.PerformClick()
                    SeitoOpen()
                    Assert.Equal({"佐藤一郎", "男", "鈴木花子", "女", "高橋三郎", "男"}, {SeitoName(1, 205), SeitoSex(1, 205), SeitoName(1, 206), SeitoSex(1, 206), SeitoName(1, 207), SeitoSex(1, 207)})
+                   Assert.Equal({"伊藤五郎", "渡辺六子"}, {SeitoName(1, 208), pasted})
                    Assert.Equal({"", "", ""}, {SeitoName(1, 204), SeitoName(1, 5), SeitoName(0, 205)})
                End Sub)
     End Sub
