@@ -478,13 +478,13 @@ Module Module0
         C_ymax = 0
 
         If str <> Nothing Then
-            str = str.Replace(vbCrLf, vbLf).Replace(vbLf, vbCrLf)    '行末がLFだけでもCRLFとして扱う
+            str = str.Replace(vbCrLf, vbLf)    '行末はCRLFでもLFだけでもLFで区切る
             Do
-                len = str.IndexOf(vbCrLf)
+                len = str.IndexOf(vbLf)
                 If len < 0 Then Exit Do
                 C_ymax = C_ymax + 1
                 StrSpl(C_ymax) = Left(str, len)
-                str = Right(str, str.Length - len - 2)
+                str = Right(str, str.Length - len - 1)
             Loop
             C_ymax = C_ymax + 1
             StrSpl(C_ymax) = str
