@@ -1,7 +1,7 @@
 ' Stand-in for the chart control of System.Windows.Forms.DataVisualization, compiled into the
 ' program in place of that library when the build is not on Windows: Mono's copy of the library is
 ' an unfinished skeleton that throws NotImplementedException when HokenSum is made. It holds only
-' the members that HokenSum.Designer.vb, Module0 (ChartDisp, GetGrType) and HokenSum.Display.vb
+' the members that HokenSum.Designer.vb, Common (ChartDisp, GetGrType) and HokenSum.Display.vb
 ' use, and draws plainly: the title, each series' values against the axis labels (bars for Column
 ' and Bar, a line otherwise), the values where Label is "#VALY", and the legend where it is enabled.
 Namespace Global.System.Windows.Forms.DataVisualization.Charting

@@ -1,8 +1,8 @@
 ' Stand-in for GetPrivateProfileStringA and WritePrivateProfileStringA of Windows' KERNEL32.DLL.
-' Module0 declared them from that DLL, which does not exist off Windows, so the program could not
-' read or write Hoken.INI. These two functions do the same work on an INI file of [section] lines
-' and key=value lines, in the ANSI code page of the current culture (932, Shift-JIS, under ja-JP),
-' as the "A" functions do on Windows.
+' The Common module declared them from that DLL, which does not exist off Windows, so the program
+' could not read or write Hoken.INI. These two functions do the same work on an INI file of
+' [section] lines and key=value lines, in the ANSI code page of the current culture (932,
+' Shift-JIS, under ja-JP), as the "A" functions do on Windows.
 Module Kernel32
 
     Private Function IniEncoding() As System.Text.Encoding

@@ -1,4 +1,4 @@
-Module Module0
+Module Common
 
     '印刷関係
     Public lm As Integer, tm As Integer, prtOK As Boolean
