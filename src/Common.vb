@@ -140,9 +140,9 @@ Module Common
     End Sub
 
     Public Sub SheetPrt(ByVal G As DataGridView, ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
-        Dim X As Integer, Y As Integer, PageFull As Boolean, Cpaint As Integer
-        Dim kot As Integer, NP1 As Integer '列幅の調節
-        Dim Znum As Integer, Col As Integer, XMax As Single
+        Dim X As Integer, Y As Integer
+        Dim kot As Integer '列幅の調節
+        Dim Znum As Integer, XMax As Single
         Dim YMax As Single                  '印刷範囲の枠
         Dim CellHi As Single                '明細の高さ
         Dim CellX As Single, CellY As Single, ColMerge As Single
@@ -151,15 +151,11 @@ Module Common
         Dim CellLines As Integer
         Dim ColHeadText As String
         Dim ColHeadVisible As Boolean
-        Dim HeaderColor As Boolean
         Dim I As Integer
         Dim sft As New System.Drawing.StringFormat()
 
-        Dim CF As System.Drawing.Font
-        Dim CB As System.Drawing.Brush
         Dim Ccb As Integer
 
-        PageFull = True
         If G.Rows.Count = 0 Then Exit Sub   'データが無い場合
 
         PageCount = PageCount + 1           '１頁加算
@@ -169,7 +165,6 @@ Module Common
 
         CellLines = G.ColumnHeadersHeight / G.Font.Size         '見出しの行数
         ColHeadVisible = G.ColumnHeadersVisible                 '見出しを印刷する？
-        HeaderColor = False '見出し行の色判定(黒か？)
 
         ColMerge = Leftmerge - lm
         YMax = UpMerge - tm
@@ -368,7 +363,7 @@ Module Common
 
     'XMLが欧文の天地を反転させる問題
     Public Function TextUp(ByVal temp As String) As String
-        Dim ck As Integer, Tk As String, I As Integer
+        Dim ck As Integer, I As Integer
         TextUp = ""
         If temp = Nothing Then temp = "" : Exit Function
         'vbtabは次の列の先頭を意味する。
@@ -385,8 +380,7 @@ Module Common
                 temp = Left$(temp, I - 1) : Exit For
             End If
         Next I
-        Tk = temp.Trim
-        Return Tk
+        Return temp.Trim
     End Function
 
     Public Sub RowBoldSet(ByVal y As Integer)
@@ -462,13 +456,11 @@ Module Common
         'クリップボードのデータを取得する
         Dim iData As IDataObject = Clipboard.GetDataObject()
         Dim str As String = Nothing
-        Dim len As Integer, Znum As Integer
-        Dim lenE As Integer
+        Dim len As Integer
         Dim K As Integer = 0
         Dim Y As Integer
-        Dim StrSpl(500) As String, Cb As Char
+        Dim StrSpl(500) As String
 
-        Cb = Chr(9)     'Tab
         'テキスト形式かどうか調べる
         If iData.GetDataPresent(DataFormats.Text) Then
             'テキスト形式でデータを取得する
@@ -548,7 +540,7 @@ Module Common
 
     Public Sub CopySheet(ByVal G As DataGridView)
         Dim Y As Integer, H As String
-        Dim X As Integer, hyou As String, strsub As String
+        Dim X As Integer, hyou As String
 
         'データをクリップボードにコピーし
         H = TitleStr & vbCrLf
@@ -592,7 +584,7 @@ Module Common
     Public Sub ChartDisp(ByVal V As Boolean, ByVal a As Integer, ByVal T As Boolean, ByVal td As Boolean,
                             ByVal DGV As DataGridView, ByVal Cht As DataVisualization.Charting.Chart, ByVal Gtitle As String,
                             ByVal x1 As Integer, ByVal x2 As Integer, ByVal y1 As Integer, ByVal y2 As Integer)
-        Dim cn As Integer, lcnt As Integer
+        Dim cn As Integer
         Dim Points As Integer = 0
         Cht.Titles.Clear()
 

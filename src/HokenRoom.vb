@@ -14,7 +14,6 @@ Public Class HokenRoom
     Dim OrgTenki As Integer       '現在の天気
 
     Private Sub HokenRoom_Load(sender As Object, e As EventArgs) Handles Me.Load
-        Dim ret As Boolean = True
         Drv = My.Application.Info.DirectoryPath     'EXEのディレクトリパス
         ' Makes sure the folder path ends with a backslash before file names are appended.
         If Drv.Substring(Len(Drv) - 1, 1) <> "\" Then Drv = Drv & "\"
@@ -109,21 +108,16 @@ Public Class HokenRoom
         行削除ToolStripMenuItem.Enabled = Admin
         保健室利用状況報告書の印刷ToolStripMenuItem.Enabled = Admin
 
-        Dim TC As New TabControl
-        TC = TabControl1
-
         ' Non-administrators get only the visit list tab. The journal tab is never added for them.
-        TC.TabPages.Clear()
+        TabControl1.TabPages.Clear()
 
         Select Case Admin
             Case True
-                TC.TabPages.Add(TabPage1)
-                TC.TabPages.Add(TabPage2)
-                TabControl1 = TC
+                TabControl1.TabPages.Add(TabPage1)
+                TabControl1.TabPages.Add(TabPage2)
                 TabControl1.SelectedIndex = 0
             Case Else
-                TC.TabPages.Add(TabPage1)
-                TabControl1 = TC
+                TabControl1.TabPages.Add(TabPage1)
                 TabControl1.SelectedIndex = 0
         End Select
 

@@ -181,16 +181,13 @@ Module room
         For recNo = 1 To 30
             FileGet(3, IllData, recNo)
             For j = 0 To 4
-                room.tempStr = IllData.kamoku(j)
-                Illname(j, recNo) = TextUp(room.tempStr)
-                room.tempStr = IllData.bunrui(j)
-                Illbunrui(j, recNo) = TextUp(room.tempStr)
+                Illname(j, recNo) = TextUp(IllData.kamoku(j))
+                Illbunrui(j, recNo) = TextUp(IllData.bunrui(j))
             Next
         Next
         FileGet(3, IllData, 32)
         For j = 0 To 4
-            room.tempStr = IllData.kamoku(j)
-            Illname(j, 32) = TextUp(room.tempStr)
+            Illname(j, 32) = TextUp(IllData.kamoku(j))
         Next
     End Sub
 
