@@ -437,8 +437,8 @@ Module Common
                             If Not Clip_Data(X, Y) Is Nothing Then
                                 'クォートを削除
                                 tempFil = Clip_Data(X, Y)
-                                tempFil = tempFil.Replace(""""c, Chr(0))   'Char0
-                                tempFil = tempFil.Replace(Chr(0), "")    'Char0
+                                tempFil = tempFil.Replace(""""c, vbNullChar)
+                                tempFil = tempFil.Replace(vbNullChar, "")
 
                             End If
                             G.Item(X + CC - 1, Y + CR - 1).Value = tempFil
@@ -498,7 +498,7 @@ Module Common
                     str = Right(str, str.Length - len - 1)
                     'テキストの最後がタブであった場合
                     If str = "" Then Exit Do
-                    If Asc(Left(str, 1)) = 9 Then
+                    If Left(str, 1) = vbTab Then
                         str = " " & str
                     End If
                 Loop

@@ -277,7 +277,7 @@ Public Class HokenRoom
         ' Saturday (green).
         WW = CDate(ComboBox1.Text & ComboBox2.Text & ComboBox3.Text).DayOfWeek
         Label5.Text = "(" & YoubiDat(WW) & "曜日)"
-        Label5.ForeColor = ColorTranslator.FromOle(QBColor(0))
+        Label5.ForeColor = Color.Black
         Select Case WW
             Case 0
                 Label5.ForeColor = Color.Red
@@ -839,9 +839,8 @@ Public Class HokenRoom
                 '枡を書く、氏名印刷
                 Dim k0 As Integer = 0
                 For i As Integer = 1 To 5
-                    ' Chr(49) is "1". A stamp box 72 units wide is drawn for each enabled
-                    ' signature, left to right.
-                    If RepPrint(i) = Chr(49) Then
+                    ' A stamp box 72 units wide is drawn for each enabled signature, left to right.
+                    If RepPrint(i) = "1" Then
                         X = X0 + k0 * 72
                         e.Graphics.DrawRectangle(P(1), X, Y, 72, 72)
                         e.Graphics.DrawString(SignName(i), PrtFont, Brushes.Black, X + 4, Y + 4)
@@ -860,12 +859,12 @@ Public Class HokenRoom
 
                 ' RepPrint(10) set to "1" prints the Western year. Otherwise the Wareki year is
                 ' used.
-                If RepPrint(10) = Chr(49) Then s = ComboBox1.Text & ComboBox2.Text & ComboBox3.Text & Label5.Text & "    " Else s = Wareki(CDate(ComboBox1.Text & ComboBox2.Text & ComboBox3.Text)) & "年" & ComboBox2.Text & ComboBox3.Text & Label5.Text & "    "
+                If RepPrint(10) = "1" Then s = ComboBox1.Text & ComboBox2.Text & ComboBox3.Text & Label5.Text & "    " Else s = Wareki(CDate(ComboBox1.Text & ComboBox2.Text & ComboBox3.Text)) & "年" & ComboBox2.Text & ComboBox3.Text & Label5.Text & "    "
 
-                If RepPrint(11) = Chr(49) Then s = s & "[" & Label1.Text & "]" & IkLeft(ComboBox4.Text, 5)
-                If RepPrint(12) = Chr(49) Then s = s & "[" & Label2.Text & "]" & IkRight(TextBox1.Text, 5) & Label4.Text & "  "
+                If RepPrint(11) = "1" Then s = s & "[" & Label1.Text & "]" & IkLeft(ComboBox4.Text, 5)
+                If RepPrint(12) = "1" Then s = s & "[" & Label2.Text & "]" & IkRight(TextBox1.Text, 5) & Label4.Text & "  "
 
-                If RepPrint(13) = Chr(49) Then
+                If RepPrint(13) = "1" Then
                     s = s & "[" & Label6.Text & "]" & IkRight(TextBox3.Text, 5)
                 End If
                 e.Graphics.DrawString(s, PrtFont, Brushes.Black, X, Y)

@@ -8,7 +8,7 @@ Public Class SeitoInfo
             ToolStripComboBox3.Items.Add(IkRight(Str(i), 2))
         Next
         ' Flags in ILLkoumoku show or hide the three Bikou columns, 9 to 11.
-        For i = 0 To 3 - 1
+        For i = 0 To 2
             If ILLkoumoku(i) = "1" Then
                 DataGridView1.Columns(i + 9).Visible = True
             Else
@@ -105,11 +105,11 @@ Public Class SeitoInfo
         k = 0
         ' h walks the school year in order: 0 to 8 are April to December (MD 4 to 12), 9 to 11 are
         ' January to March.
-        For h = 0 To 12 - 1
+        For h = 0 To 11
             Select Case h
-                Case 0 To 9 - 1
+                Case 0 To 8
                     MD = h + 4
-                Case 9 To 12 - 1
+                Case 9 To 11
                     MD = h - 8
             End Select
             For dd = 1 To MonthDay(MD)
@@ -138,7 +138,7 @@ Public Class SeitoInfo
                             ' Record 34 gives p = 2, which is May.
                             p = Int((M - 1) / 31) + 1
                             Select Case p
-                                Case 1 To 8 + 1
+                                Case 1 To 9
                                     personS = CStr(p + 3) + "月" + CStr((M - 1) Mod 31 + 1) + "日"
                                     ' personS1 is the zero-padded form for the grid. personS is
                                     ' unpadded and is used only to build the date below.

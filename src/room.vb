@@ -134,12 +134,12 @@ Module room
     Sub DataInit()
         Dim recNo As Short
         Cursor.Current = Cursors.WaitCursor
-        ' 11 * 31 + 31 = 372 records, twelve blocks of 31.
-        For recNo = 1 To 11 * 31 + 31
+        ' 372 records, twelve blocks of 31.
+        For recNo = 1 To 372
             HokenData = Nothing
             FilePut(1, HokenData, recNo)
         Next
-        For recNo = 1 To 11 * 31 + 31
+        For recNo = 1 To 372
             HokenData.Ondo = ""
             HokenData.Situdo = ""
             HokenData.Tenki = 0
@@ -200,7 +200,7 @@ Module room
         FileOpen(2, DataDrv + "seito.DAT", OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, 60)
         If LOF(2) = 0 Then
             ' 1201 records are created, but only 1 to 1200 are cleared and read.
-            For recNo = 1 To 1200 + 1
+            For recNo = 1 To 1201
                 SeitoData = Nothing
                 FilePut(2, SeitoData, recNo)
             Next
