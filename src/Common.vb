@@ -494,7 +494,7 @@ Module Common
                         Exit Do
                     End If
                     K = K + 1
-                    Clip_Data(K, Y) = TextUp((Left(str, len)))
+                    Clip_Data(K, Y) = TextUp(Left(str, len))
                     str = Right(str, str.Length - len - 1)
                     'テキストの最後がタブであった場合
                     If str = "" Then Exit Do

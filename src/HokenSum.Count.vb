@@ -100,15 +100,15 @@ Partial Public Class HokenSum
                 ' Months 4 to 12 fall in the first calendar year, 1 to 3 in the next, so ii is the
                 ' calendar month for MonthDay.
                 If x >= 0 And x <= 8 Then
-                    ii = CShort(x + 4)
+                    ii = x + 4
                 ElseIf x >= 9 And x <= 11 Then
-                    ii = CShort(x - 8)
+                    ii = x - 8
                 End If
                 For j = 1 To room.MonthDay(ii)
                     ' One record per day, 31 per month whether the month has them or not: x is the
                     ' school-month index (0 = April, 11 = March). January the 8th is 9*31 + 8 =
                     ' 287.
-                    rec = CShort(x * 31 + j)
+                    rec = x * 31 + j
                     FileGet(1, room.HokenData, rec)
                     ' Each day record holds 50 visit slots; empty ones fail the No check.
                     For i = 1 To 50
@@ -129,10 +129,10 @@ Partial Public Class HokenSum
                                 ' Pupil key is (class-1)*100 + number, so class 3 number 15 is
                                 ' 215; the largest, class 12 number 100, is 1200 and still fits
                                 ' FindData.
-                                GK = (dd - 1) * 100 + (num)
-                                GA = CShort(mm)
+                                GK = (dd - 1) * 100 + num
+                                GA = mm
                                 sei = 0
-                                Select Case room.SeitoSex(mm - 1, CInt(GK))
+                                Select Case room.SeitoSex(mm - 1, GK)
                                     Case "男", "1"
                                         sei = 1
                                     Case "女", "2"
@@ -143,8 +143,8 @@ Partial Public Class HokenSum
                                 If sei <> 0 Then
                                     ' Index 12 holds the pupil's whole-year count next to the
                                     ' twelve months.
-                                    FindData(mm - 1, CInt(GK), CInt(x)) = FindData(mm - 1, CInt(GK), CInt(x)) + 1
-                                    FindData(mm - 1, CInt(GK), 12) = FindData(mm - 1, CInt(GK), 12) + 1
+                                    FindData(mm - 1, GK, x) = FindData(mm - 1, GK, x) + 1
+                                    FindData(mm - 1, GK, 12) = FindData(mm - 1, GK, 12) + 1
                                     ct = ct + 1
                                     Sheet.Rows.Add(New Object() {IkRight(Str(ct), 3)})
 
@@ -168,14 +168,14 @@ Partial Public Class HokenSum
                                     ' Weekday gives 1 for Sunday to 7 for Saturday. YoubiDat is
                                     ' indexed from Sunday, while wcx shifts to Monday = 1 up to
                                     ' Sunday = 7 for the YS rows.
-                                    wc = (Weekday(CDate(yy & strDay)))
+                                    wc = Weekday(CDate(yy & strDay))
                                     Dim wcx As Short
                                     wcx = wc - 1
                                     If wcx = 0 Then wcx = 7
                                     Sheet(2, ct - 1).Value = room.YoubiDat(wc - 1)
                                     Sheet(3, ct - 1).Value = IkRight(Str(mm), 2)
-                                    Sheet(4, ct - 1).Value = IkRight(CStr(dd), 2)
-                                    Sheet(5, ct - 1).Value = IkRight(CStr(num), 3)
+                                    Sheet(4, ct - 1).Value = IkRight(dd, 2)
+                                    Sheet(5, ct - 1).Value = IkRight(num, 3)
                                     Sheet(6, ct - 1).Value = room.SeitoName(mm - 1, GK)
                                     Sheet(7, ct - 1).Value = room.SeitoSex(mm - 1, GK)
                                     code = room.HokenData.RoomData(i - 1).Ill '疾病1
@@ -186,7 +186,7 @@ Partial Public Class HokenSum
                                     Sheet(9, ct - 1).Value = room.Illbunrui(0, code)
                                     ' SumSS takes no arguments; IllCODE and SumType must be set
                                     ' before each call.
-                                    IllCODE = CShort(code)
+                                    IllCODE = code
                                     SumType = 0
                                     SumSS()
                                     '---疾病集計
@@ -231,14 +231,14 @@ Partial Public Class HokenSum
                                     code = room.HokenData.RoomData(i - 1).Result
                                     If code < 0 Or code > 30 Then code = 0
                                     Sheet(13, ct - 1).Value = room.Illname(1, code)
-                                    IllCODE = CShort(code)
+                                    IllCODE = code
                                     SumType = 1
                                     SumSS()
                                     For q As Short = 1 To 3
                                         code = room.HokenData.RoomData(i - 1).Bikou(q - 1)
                                         If code < 0 Or code > 30 Then code = 0
                                         Sheet(13 + q, ct - 1).Value = room.Illname(q + 1, code)
-                                        IllCODE = CShort(code)
+                                        IllCODE = code
                                         SumType = q + 1
                                         SumSS()
 

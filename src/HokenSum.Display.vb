@@ -254,7 +254,7 @@ Partial Public Class HokenSum
         s += "対象学年："
         For gr = 1 To 3
             If ckGaku(gr) Then
-                s += CStr(gr) & "年/"
+                s += gr & "年/"
             End If
         Next
         TitleStr += s
@@ -428,13 +428,13 @@ Partial Public Class HokenSum
             Exit Sub
         End If
 
-        Dim row As Short = CShort(Grid2.CurrentCell.RowIndex)
+        Dim row As Short = Grid2.CurrentCell.RowIndex
 
         ' These are the padded 1-based texts written by FindDisp, parsed back; the combos are
         ' 0-based, hence the "- 1" below.
-        Dim gr As Integer = IkInt(CStr(Grid2(1, row).Value))
-        Dim sei As Integer = IkInt(CStr(Grid2(2, row).Value))
-        Dim rn As Integer = IkInt(CStr(Grid2(3, row).Value))
+        Dim gr As Integer = IkInt(Grid2(1, row).Value)
+        Dim sei As Integer = IkInt(Grid2(2, row).Value)
+        Dim rn As Integer = IkInt(Grid2(3, row).Value)
 
         SeitoInfo.Show()
 
