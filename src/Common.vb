@@ -7,12 +7,12 @@ Module Common
     Public TitleStr As String       '標題
     Public MemoText As String       '印刷するメモ部分
     Public SheetZ As Single         '印刷出力の下端
-    Public UpMergeSub As Single     'メモつき印刷での次頁キャプチャ開始位置
+    Public TopMarginSub As Single   'メモつき印刷での次頁キャプチャ開始位置
 
-    Public Leftmerge As Integer = 80
-    Public UpMerge As Integer = 60
-    Public RightMerge As Integer = 80
-    Public BtmMerge As Integer = 60
+    Public LeftMargin As Integer = 80
+    Public TopMargin As Integer = 60
+    Public RightMargin As Integer = 80
+    Public BottomMargin As Integer = 60
     Public HabaRatio As Single = 1
     Public PrtDateTime As String
     Public PrintPropIndex As Integer
@@ -145,8 +145,8 @@ Module Common
         Dim Znum As Integer, XMax As Single
         Dim YMax As Single                  '印刷範囲の枠
         Dim CellHi As Single                '明細の高さ
-        Dim CellX As Single, CellY As Single, ColMerge As Single
-        Dim MidasiMergin As Single
+        Dim CellX As Single, CellY As Single, ColMargin As Single
+        Dim MidasiMargin As Single
         Dim CellRatio As Double
         Dim CellLines As Integer
         Dim ColHeadText As String
@@ -160,16 +160,16 @@ Module Common
 
         PageCount = PageCount + 1           '１頁加算
         CellHi = G.Rows(0).Height * 0.9 * HabaRatio
-        MidasiMergin = 4 * HabaRatio         '見出しと明細の隙間
+        MidasiMargin = 4 * HabaRatio         '見出しと明細の隙間
         CellRatio = G.ColumnHeadersHeight / G.Rows(0).Height    '見出し行数
 
         CellLines = G.ColumnHeadersHeight / G.Font.Size         '見出しの行数
         ColHeadVisible = G.ColumnHeadersVisible                 '見出しを印刷する？
 
-        ColMerge = Leftmerge - lm
-        YMax = UpMerge - tm
-        CellX = Leftmerge - lm
-        CellY = UpMerge - tm
+        ColMargin = LeftMargin - lm
+        YMax = TopMargin - tm
+        CellX = LeftMargin - lm
+        CellY = TopMargin - tm
         ColHeadText = ""
         sft.Alignment = StringAlignment.Far
         PrtFont = New Font(PrtFont.Name, NewSize, FontStyle.Regular)
@@ -185,7 +185,7 @@ Module Common
         e.Graphics.DrawString(S1, TitleFont, Brushes.Black, CellX, YMax)
         PrtFont = New Font(PrtFont.Name, NewSize, FontStyle.Regular)
 
-        CellY = YMax + TitleFont.Height + MidasiMergin + (CellRatio * CellHi / 2 - PrtFont.Height / 2) '2
+        CellY = YMax + TitleFont.Height + MidasiMargin + (CellRatio * CellHi / 2 - PrtFont.Height / 2) '2
         If ColHeadVisible Then
             If ColHeadVisible = True Then
                 For X = 0 To G.Columns.Count - 1
@@ -202,9 +202,9 @@ Module Common
                                         If Mid(ColHeadText, I, 2) = vbCrLf Then Znum = Znum + 1
                                     Next I
                                     If Znum > 2 Then
-                                        e.Graphics.DrawString(room.tempStr, PrtFont, Brushes.Black, CellX, YMax + TitleFont.Height + MidasiMergin)
+                                        e.Graphics.DrawString(room.tempStr, PrtFont, Brushes.Black, CellX, YMax + TitleFont.Height + MidasiMargin)
                                     Else
-                                        e.Graphics.DrawString(room.tempStr, PrtFont, Brushes.Black, CellX, CellY - MidasiMergin)
+                                        e.Graphics.DrawString(room.tempStr, PrtFont, Brushes.Black, CellX, CellY - MidasiMargin)
                                     End If
                                 Else
                                     If G.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells Then
@@ -217,7 +217,7 @@ Module Common
                                                 ColHeadText = ColHeadText & Mid(room.tempStr, I, 1) & vbCrLf
                                             Next I
                                             PrtFont = New Font(PrtFont.Name, CSng(NewSize * 0.9), FontStyle.Regular)
-                                            e.Graphics.DrawString(ColHeadText, PrtFont, Brushes.Black, CellX + MidasiMergin, YMax + TitleFont.Height + MidasiMergin + MidasiMergin / 2)
+                                            e.Graphics.DrawString(ColHeadText, PrtFont, Brushes.Black, CellX + MidasiMargin, YMax + TitleFont.Height + MidasiMargin + MidasiMargin / 2)
                                         ElseIf kot <= 50 Then '文字が入り切らない場合
                                             If G.Columns(X).Width <= 50 And ColHeadText.Length > 3 Then
 
@@ -226,7 +226,7 @@ Module Common
                                                     ColHeadText = ColHeadText & Mid(room.tempStr, I, 1) & vbCrLf
                                                 Next I
                                                 PrtFont = New Font(PrtFont.FontFamily.Name, CSng(NewSize * 0.9), FontStyle.Regular)
-                                                e.Graphics.DrawString(ColHeadText, PrtFont, Brushes.Black, CellX + MidasiMergin, YMax + TitleFont.Height + MidasiMergin + MidasiMergin / 2)
+                                                e.Graphics.DrawString(ColHeadText, PrtFont, Brushes.Black, CellX + MidasiMargin, YMax + TitleFont.Height + MidasiMargin + MidasiMargin / 2)
                                             Else
                                                 e.Graphics.DrawString(ColHeadText, PrtFont, Brushes.Black, CellX, CellY)
                                             End If
@@ -251,27 +251,27 @@ Module Common
         XMax = CellX
         If ColHeadVisible Then
             If ColHeadVisible = True Then
-                CellY = YMax + (TitleFont.Height) + MidasiMergin
-                e.Graphics.DrawLine(P(1), ColMerge, CellY, XMax, CellY)
-                CellY = CellY + (CellRatio * CellHi) + MidasiMergin
+                CellY = YMax + (TitleFont.Height) + MidasiMargin
+                e.Graphics.DrawLine(P(1), ColMargin, CellY, XMax, CellY)
+                CellY = CellY + (CellRatio * CellHi) + MidasiMargin
             End If
         Else
-            CellY = YMax + TitleFont.Height + MidasiMergin * 1.5
+            CellY = YMax + TitleFont.Height + MidasiMargin * 1.5
         End If
 
 
         Dim Cbrush() As System.Drawing.Brush = {Brushes.Black, Brushes.Red}
         For Y = PrintPropIndex To G.Rows.Count - 1
             If G.Rows(Y).Visible Then
-                CellX = Leftmerge - lm
+                CellX = LeftMargin - lm
                 For X = 0 To G.Columns.Count - 1 '制限あり
                     If StLine(Y) = X Then
-                        e.Graphics.DrawLine(P(RowBold(Y)), CellX, CellY - MidasiMergin / 2, XMax, CellY - MidasiMergin / 2)
+                        e.Graphics.DrawLine(P(RowBold(Y)), CellX, CellY - MidasiMargin / 2, XMax, CellY - MidasiMargin / 2)
                         Exit For
                     End If
                     CellX = CellX + G.Columns(X).Width * HabaRatio
                 Next X
-                CellX = Leftmerge - lm
+                CellX = LeftMargin - lm
                 For X = 0 To G.Columns.Count - 1
                     If G.Columns(X).Visible Then        '縦のラインは欄幅で決定
                         PrtFont = New Font(PrtFont.Name, NewSize, FontStyle.Regular)
@@ -289,7 +289,7 @@ Module Common
                         End Select
 
                         Dim ColWidth As Single = G.Columns(X).Width * HabaRatio
-                        Dim CellArea As New RectangleF(CellX, CellY, ColWidth, CellHi - MidasiMergin * HabaRatio)
+                        Dim CellArea As New RectangleF(CellX, CellY, ColWidth, CellHi - MidasiMargin * HabaRatio)
                         room.tempStr = G(X, Y).Value '値段の列で
 
                         CellX = CellX + ColWidth
@@ -322,33 +322,33 @@ Module Common
             End If
         Next Y
 
-        e.Graphics.DrawLine(P(1), ColMerge, CellY - MidasiMergin / 2, XMax, CellY - MidasiMergin / 2)
+        e.Graphics.DrawLine(P(1), ColMargin, CellY - MidasiMargin / 2, XMax, CellY - MidasiMargin / 2)
 
         SheetZ = CellY
-        CellX = ColMerge
+        CellX = ColMargin
         For X = 0 To G.Columns.Count - 1
             If G.Columns(X).Visible Then
                 Select Case UpLine(X)
                     Case 0
-                        e.Graphics.DrawLine(P(ColBold(X)), CellX, YMax + TitleFont.Height + MidasiMergin,
-                                        CellX, CellY - MidasiMergin / 2)
+                        e.Graphics.DrawLine(P(ColBold(X)), CellX, YMax + TitleFont.Height + MidasiMargin,
+                                        CellX, CellY - MidasiMargin / 2)
                     Case 1
-                        e.Graphics.DrawLine(P(ColBold(X)), CellX, CSng(YMax + TitleFont.Height + CInt(CellRatio * CellHi) + (MidasiMergin * 1.5)),
-                                        CellX, CellY - MidasiMergin / 2)
+                        e.Graphics.DrawLine(P(ColBold(X)), CellX, CSng(YMax + TitleFont.Height + CInt(CellRatio * CellHi) + (MidasiMargin * 1.5)),
+                                        CellX, CellY - MidasiMargin / 2)
                 End Select
                 CellX = CellX + G.Columns(X).Width * HabaRatio
             End If
         Next X
 
-        e.Graphics.DrawLine(P(R_Bold), CellX, YMax + TitleFont.Height + MidasiMergin,
-                        CellX, CellY - MidasiMergin / 2)
+        e.Graphics.DrawLine(P(R_Bold), CellX, YMax + TitleFont.Height + MidasiMargin,
+                        CellX, CellY - MidasiMargin / 2)
 
         If MemoText <> "" Then              'メモは別枠で印字 1行だけ
-            Dim r As New RectangleF(ColMerge, CellY + MidasiMergin, e.MarginBounds.Width, e.MarginBounds.Bottom - CellY)
+            Dim r As New RectangleF(ColMargin, CellY + MidasiMargin, e.MarginBounds.Width, e.MarginBounds.Bottom - CellY)
             e.Graphics.DrawString(MemoText, PrtFont, Cbrush(Ccb), r)
             MemoText = ""
         End If
-        UpMergeSub = CellY
+        TopMarginSub = CellY
 
         PrintPropIndex = Y + 1
         If PrintPropIndex >= G.Rows.Count Then e.HasMorePages = False

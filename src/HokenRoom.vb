@@ -819,8 +819,8 @@ Public Class HokenRoom
 
                 PageCount += 1 '頁数
 
-                X0 = Leftmerge - lm
-                Y0 = UpMerge - lm   '印刷座標（左上）
+                X0 = LeftMargin - lm
+                Y0 = TopMargin - lm   '印刷座標（左上）
 
                 '表題
                 SF.Alignment = StringAlignment.Center '中央合わせにセット
@@ -901,16 +901,16 @@ Public Class HokenRoom
                 '印刷
 
                 Dim UM As Integer
-                UM = UpMerge
+                UM = TopMargin
                 TitleStr = "[保健室利用生徒一覧]"
-                ' UpMerge is moved temporarily so the table starts below the journal, then
+                ' TopMargin is moved temporarily so the table starts below the journal, then
                 ' restored.
-                UpMerge = Y
+                TopMargin = Y
                 NewSize = 8
 
                 Call SheetPrt(DataGridView1, sender, e)
 
-                UpMerge = UM
+                TopMargin = UM
                 NewSize = 10
 
                 For i As Integer = 1 To 50

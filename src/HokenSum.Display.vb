@@ -319,7 +319,7 @@ Partial Public Class HokenSum
                 Using stream As New System.IO.MemoryStream()
                     Chart1.SaveImage(stream, System.Drawing.Imaging.ImageFormat.Bmp)
                     bmpimage = New System.Drawing.Bitmap(stream)
-                    e.Graphics.DrawImage(bmpimage, Leftmerge, 200, Chart1.Width, Chart1.Height)
+                    e.Graphics.DrawImage(bmpimage, LeftMargin, 200, Chart1.Width, Chart1.Height)
                     bmpimage.Dispose()
                 End Using
 
@@ -336,7 +336,7 @@ Partial Public Class HokenSum
                 Using stream As New System.IO.MemoryStream()
                     Chart2.SaveImage(stream, System.Drawing.Imaging.ImageFormat.Bmp)
                     bmpimage = New System.Drawing.Bitmap(stream)
-                    e.Graphics.DrawImage(bmpimage, Leftmerge, 200, Chart2.Width, Chart2.Height)
+                    e.Graphics.DrawImage(bmpimage, LeftMargin, 200, Chart2.Width, Chart2.Height)
                     bmpimage.Dispose()
                 End Using
 
