@@ -44,7 +44,7 @@ Module Common
     Public Clip_Data(100, 500) As Object
     Public C_xmax As Integer
     Public C_ymax As Integer
-    Public RedtoItakic As Boolean
+    Public RedToItalic As Boolean
 
 
     Public Sub PrinterList(ByVal C As ComboBox)
@@ -278,7 +278,7 @@ Module Common
                         Select Case G(X, Y).Style.ForeColor
                             Case Color.Red
                                 Ccb = 1
-                                If RedtoItakic Then
+                                If RedToItalic Then
                                     PrtFont = New Font(PrtFont.Name, NewSize, FontStyle.Italic)
                                 End If
                             Case Color.Magenta
