@@ -109,7 +109,7 @@ Module Common
         Next
 
         For I = 0 To 3
-            room.OrgDairy(I) = IniFileRead("HOKEN", "日誌 " & I, "", room.inifile)
+            room.OrgDiary(I) = IniFileRead("HOKEN", "日誌 " & I, "", room.inifile)
         Next
     End Sub
 
@@ -135,7 +135,7 @@ Module Common
         Next
 
         For I = 0 To 3
-            IniFileWrite("HOKEN", "日誌 " & I, room.OrgDairy(I), room.inifile)
+            IniFileWrite("HOKEN", "日誌 " & I, room.OrgDiary(I), room.inifile)
         Next
     End Sub
 

@@ -452,7 +452,7 @@ Public Class HokenRoom
         strSt = TextUp(HokenData.comment)
         ' An empty journal is filled with the template lines, so an unchanged template also counts
         ' as the original text for NissiSave.
-        If strSt = "" Then strSt = OrgDairy(0) & vbCrLf & OrgDairy(1) & vbCrLf & OrgDairy(2) & vbCrLf & OrgDairy(3)
+        If strSt = "" Then strSt = OrgDiary(0) & vbCrLf & OrgDiary(1) & vbCrLf & OrgDiary(2) & vbCrLf & OrgDiary(3)
         TextBox2.Text = strSt
 
         OrgNissiText = strSt

@@ -1,13 +1,13 @@
 Public Class RoomOption
     ' The boxes in the order of the values that they edit.
-    Dim CodeBox(), SignBox(), DairyBox() As TextBox
+    Dim CodeBox(), SignBox(), DiaryBox() As TextBox
     Dim ShowCheck(), SignCheck(), RepCheck() As CheckBox
 
     Private Sub RoomOption_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim i As Integer
         CodeBox = {TextBox6, TextBox7, TextBox8, TextBox9, TextBox10}     'IllTitle(0)～(4)
         SignBox = {TextBox11, TextBox12, TextBox13, TextBox14, TextBox15} 'SignName(1)～(5)
-        DairyBox = {TextBox16, TextBox17, TextBox18, TextBox19}           'OrgDairy(0)～(3)
+        DiaryBox = {TextBox16, TextBox17, TextBox18, TextBox19}           'OrgDiary(0)～(3)
         ShowCheck = {CheckBox1, CheckBox2, CheckBox3}                     'ILLkoumoku(0)～(2)
         SignCheck = {CheckBox4, CheckBox5, CheckBox6, CheckBox7, CheckBox8} 'RepPrint(1)～(5)
         RepCheck = {CheckBox9, CheckBox10, CheckBox11, CheckBox12}        'RepPrint(10)～(13)
@@ -24,7 +24,7 @@ Public Class RoomOption
             SignCheck(i).Checked = RepPrint(i + 1) = "1"
         Next
         For i = 0 To 3
-            DairyBox(i).Text = OrgDairy(i)
+            DiaryBox(i).Text = OrgDiary(i)
             RepCheck(i).Checked = RepPrint(i + 10) = "1"
         Next
         For i = 0 To 2
@@ -49,7 +49,7 @@ Public Class RoomOption
             RepPrint(i + 1) = If(SignCheck(i).Checked, "1", "")
         Next
         For i = 0 To 3
-            OrgDairy(i) = DairyBox(i).Text
+            OrgDiary(i) = DiaryBox(i).Text
             RepPrint(i + 10) = If(RepCheck(i).Checked, "1", "")
         Next
         For i = 0 To 2

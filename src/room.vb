@@ -92,7 +92,7 @@ Module room
     Public ILLkoumoku(2) As String
     Public RepPrint(15) As String
     Public SignName(5) As String
-    Public OrgDairy(3) As String
+    Public OrgDiary(3) As String
     Public YoubiDat As String() = {"日", "月", "火", "水", "木", "金", "土"}
     Public NewOld(367) As Short
     ''' <summary>

@@ -102,7 +102,7 @@ Public Class DayTests
     Sub JournalIsSavedWhenTheDayChangesAndEmptyDayShowsTheTemplate()
         UI.Run(Sub()
                    Dim main = StartMain()
-                   OrgDairy(0) = "来室者の様子"
+                   OrgDiary(0) = "来室者の様子"
                    ShowDay(main, 6, 2)
                    Assert.Equal("来室者の様子" & vbCrLf & vbCrLf & vbCrLf, main.TextBox2.Text)
                    main.TextBox2.Text = "発熱の生徒が多い"

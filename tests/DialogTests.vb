@@ -85,9 +85,9 @@ Public Class DialogTests
                    Assert.Equal(1, Flag)
                    Assert.Equal("連絡事項", main.DataGridView1.Columns(13).HeaderText)
                    Assert.False(main.DataGridView1.Columns(12).Visible)
-                   SchoolName = "" : IllTitle(3) = "" : RepPrint(1) = "1" : RepPrint(13) = "" : OrgDairy(0) = ""
+                   SchoolName = "" : IllTitle(3) = "" : RepPrint(1) = "1" : RepPrint(13) = "" : OrgDiary(0) = ""
                    Readini()
-                   Assert.Equal({"さくら市立第一中学校", "連絡事項", "", "", "1", "来室者の様子"}, {SchoolName, IllTitle(3), ILLkoumoku(0), RepPrint(1), RepPrint(13), OrgDairy(0)})
+                   Assert.Equal({"さくら市立第一中学校", "連絡事項", "", "", "1", "来室者の様子"}, {SchoolName, IllTitle(3), ILLkoumoku(0), RepPrint(1), RepPrint(13), OrgDiary(0)})
                End Sub)
     End Sub
 

@@ -25,15 +25,15 @@ Public Class StartTests
                    room.IllTitle(2) = "発生場所"
                    room.ILLkoumoku(2) = "1"
                    room.RepPrint(13) = "1"
-                   room.OrgDairy(3) = "来室者の様子"
+                   room.OrgDiary(3) = "来室者の様子"
                    WriteIni()
-                   room.SchoolName = "" : room.IllTitle(2) = "" : room.ILLkoumoku(2) = "" : room.RepPrint(13) = "" : room.OrgDairy(3) = ""
+                   room.SchoolName = "" : room.IllTitle(2) = "" : room.ILLkoumoku(2) = "" : room.RepPrint(13) = "" : room.OrgDiary(3) = ""
                    Readini()
                    Assert.Equal("さくら市立第一中学校", room.SchoolName)
                    Assert.Equal("発生場所", room.IllTitle(2))
                    Assert.Equal("1", room.ILLkoumoku(2))
                    Assert.Equal("1", room.RepPrint(13))
-                   Assert.Equal("来室者の様子", room.OrgDairy(3))
+                   Assert.Equal("来室者の様子", room.OrgDiary(3))
                    Assert.Equal("保健室利用状況報告書", room.ReportName)
                End Sub)
     End Sub
