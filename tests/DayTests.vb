@@ -1,6 +1,6 @@
 Imports HokenRoom
 
-' Issue 4: the main window's day records and the student view.
+' The main window's day records and the student view.
 Public Class DayTests
 
     Private Shared Function Shown(ByVal main As HokenRoom.HokenRoom) As Date

@@ -1,6 +1,6 @@
 Imports HokenRoom
 
-' Issues 7, 8 and 9: the roster (データ作成), the code lists (コード表), 環境設定 and バージョン情報.
+' The roster (データ作成), the code lists (コード表), 環境設定 and バージョン情報.
 Public Class DialogTests
 
     <Fact>

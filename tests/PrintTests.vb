@@ -1,6 +1,6 @@
 Imports HokenRoom
 
-' Issue 6: every print job goes through the print options dialog into its PrintPage handler.
+' Every print job goes through the print options dialog into its PrintPage handler.
 Public Class PrintTests
 
     Private Shared Function WithVisit() As HokenRoom.HokenRoom

@@ -1,6 +1,6 @@
 Imports HokenRoom
 
-' Issues 2 and 3: the program starts behind its login, opens today's record, and keeps Hoken.INI.
+' The program starts behind its login, opens today's record, and keeps Hoken.INI.
 Public Class StartTests
 
     <Fact>

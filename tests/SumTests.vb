@@ -1,6 +1,6 @@
 Imports HokenRoom
 
-' Issue 5: the statistics window counts the checked months and grades and draws its charts.
+' The statistics window counts the checked months and grades and draws its charts.
 Public Class SumTests
 
     ' Five visits: 佐藤 (1年1組1番, 男) on 5月20日 and 1月8日, 山田 (2年3組15番, 女) on 5月20日, 5月21日
